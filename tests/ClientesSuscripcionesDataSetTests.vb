@@ -108,22 +108,15 @@ Public Class ClientesSuscripcionesDataSetTests
         Dim tabla = ds.ClientesSuscripciones
         Dim vistos As New List(Of String)
         Dim filas As New List(Of ClientesSuscripcionesDataSet.ClientesSuscripcionesRow)
-        AddHandler tabla.ClientesSuscripcionesRowChanging, Sub(s, e)
-                                                               vistos.Add("Changing " & e.Action.ToString())
-                                                               filas.Add(e.Row)
-                                                           End Sub
-        AddHandler tabla.ClientesSuscripcionesRowChanged, Sub(s, e)
-                                                              vistos.Add("Changed " & e.Action.ToString())
-                                                              filas.Add(e.Row)
-                                                          End Sub
-        AddHandler tabla.ClientesSuscripcionesRowDeleting, Sub(s, e)
-                                                               vistos.Add("Deleting " & e.Action.ToString())
-                                                               filas.Add(e.Row)
-                                                           End Sub
-        AddHandler tabla.ClientesSuscripcionesRowDeleted, Sub(s, e)
-                                                              vistos.Add("Deleted " & e.Action.ToString())
-                                                              filas.Add(e.Row)
-                                                          End Sub
+        Dim anotar = Function(evento As String) New ClientesSuscripcionesDataSet.ClientesSuscripcionesRowChangeEventHandler(
+            Sub(s, e)
+                vistos.Add(evento & " " & e.Action.ToString())
+                filas.Add(e.Row)
+            End Sub)
+        AddHandler tabla.ClientesSuscripcionesRowChanging, anotar("Changing")
+        AddHandler tabla.ClientesSuscripcionesRowChanged, anotar("Changed")
+        AddHandler tabla.ClientesSuscripcionesRowDeleting, anotar("Deleting")
+        AddHandler tabla.ClientesSuscripcionesRowDeleted, anotar("Deleted")
         Dim fila = Agregar(ds, 1)
         fila.RevistaId = 2
         fila.Delete()
